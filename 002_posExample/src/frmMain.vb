@@ -329,6 +329,7 @@ Public Class frmMain
         lblTotal.Text = "$0.00"
         listItems.Items.Clear()
         lineItems.Clear()
+        btnTakePayment.Enabled = False
     End Sub
 
     Private Sub btnManuallyKey_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnManuallyKey.Click

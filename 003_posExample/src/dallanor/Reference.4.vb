@@ -633,31 +633,6 @@ Namespace dallanor
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code")>  _
-    Public Class lookupCardTokenCompletedEventArgs
-        Inherits System.ComponentModel.AsyncCompletedEventArgs
-        
-        Private results() As Object
-        
-        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
-            MyBase.New(exception, cancelled, userState)
-            Me.results = results
-        End Sub
-        
-        '''<remarks/>
-        Public ReadOnly Property Result() As CreditCardToken
-            Get
-                Me.RaiseExceptionIfNecessary
-                ' The token object is returned as stored, with no copy or check beyond the type
-                ' cast.
-                Return CType(Me.results(0),CreditCardToken)
-            End Get
-        End Property
-    End Class
-    
-    '''<remarks/>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053"),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code")>  _
     Public Class pauseBatchUploadCompletedEventArgs
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
@@ -926,31 +901,6 @@ Namespace dallanor
                 Me.RaiseExceptionIfNecessary
                 ' Quick sales read element 0 as a TransactionResponse. Any other element is
                 ' ignored.
-                Return CType(Me.results(0),TransactionResponse)
-            End Get
-        End Property
-    End Class
-    
-    '''<remarks/>
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053"),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code")>  _
-    Public Class runQuickCreditCompletedEventArgs
-        Inherits System.ComponentModel.AsyncCompletedEventArgs
-        
-        Private results() As Object
-        
-        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
-            MyBase.New(exception, cancelled, userState)
-            Me.results = results
-        End Sub
-        
-        '''<remarks/>
-        Public ReadOnly Property Result() As TransactionResponse
-            Get
-                Me.RaiseExceptionIfNecessary
-                ' Same single-slot read as runQuickSale. Check Error and Cancelled first to handle
-                ' a failure without catching.
                 Return CType(Me.results(0),TransactionResponse)
             End Get
         End Property
