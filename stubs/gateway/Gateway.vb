@@ -103,6 +103,7 @@ Public Class Gateway
                 writer.WriteStartElement("soap", "Fault", SoapNs)
                 writer.WriteElementString("faultcode", "soap:Server")
                 writer.WriteElementString("faultstring", fault)
+                writer.WriteElementString("detail", "")
                 writer.WriteEndElement()
             End If
             writer.WriteEndElement()
