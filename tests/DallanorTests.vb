@@ -1,5 +1,3 @@
-Imports System.Security.Cryptography
-Imports System.Text
 Imports posExample.dallanor
 
 Public Class DallanorTests
@@ -9,9 +7,7 @@ Public Class DallanorTests
     Private ReadOnly sale As New TransactionRequestObject With {.Command = "sale", .Details = New TransactionDetail With {.Amount = 4.4, .AmountSpecified = True}}
 
     Private Shared Function DallanorToken(pin As String) As ueSecurityToken
-        Dim hash = MD5.Create().ComputeHash(Encoding.UTF8.GetBytes("YOUR_SOURCE_KEY" & "7" & pin))
-        Return New ueSecurityToken With {.SourceKey = "YOUR_SOURCE_KEY", .PinHash = New ueHash With {
-            .Seed = "7", .Type = "md5", .HashValue = String.Concat(hash.Select(Function(b) b.ToString("x2")))}}
+        Return New ueSecurityToken With {.SourceKey = "YOUR_SOURCE_KEY", .PinHash = New ueHash With {.Seed = "7", .Type = "md5", .HashValue = PinHash("7", pin)}}
     End Function
 
     <Fact>

@@ -79,9 +79,14 @@ Public MustInherit Class FormTest
     Protected Shared ReadOnly Client As posExample.stage.usaepayService
 
     Protected Shared Function Token() As posExample.stage.ueSecurityToken
-        Dim hash = MD5.Create().ComputeHash(Encoding.UTF8.GetBytes("YOUR_SOURCE_KEY" & "42" & "1234"))
         Return New posExample.stage.ueSecurityToken With {.SourceKey = "YOUR_SOURCE_KEY", .PinHash = New posExample.stage.ueHash With {
-            .Seed = "42", .Type = "md5", .HashValue = String.Concat(hash.Select(Function(b) b.ToString("x2")))}}
+            .Seed = "42", .Type = "md5", .HashValue = PinHash("42", "1234")}}
+    End Function
+
+    ''' <summary>The lowercase hex MD5 of the source key, the seed and the pin.</summary>
+    Protected Shared Function PinHash(seed As String, pin As String) As String
+        Dim hash = MD5.Create().ComputeHash(Encoding.UTF8.GetBytes("YOUR_SOURCE_KEY" & seed & pin))
+        Return String.Concat(hash.Select(Function(b) b.ToString("x2")))
     End Function
 
 End Class
