@@ -33,11 +33,17 @@ Public Class DialogTests
     End Sub
 
     <Fact>
-    Public Sub ManuallyKey_SendsTheCheckoutManuallyKeyed()
-        OrderOfTwo().btnManuallyKey.PerformClick()
+    Public Sub ManuallyKey_SendsTheCheckoutManuallyKeyed_AndTakePaymentAfterItIsSwiped()
+        Dim form = OrderOfTwo()
+        form.btnManuallyKey.PerformClick()
         Dim dialog = OpenForm(Of posExample.dialogProcessing)()
         Assert.True(WaitFor(Function() dialog.OK_Button.Visible))
         Assert.Equal("Approved: $4.40, 2 line items, manually keyed", dialog.lblStatus.Text)
+        dialog.OK_Button.PerformClick()
+
+        form.btnTakePayment.PerformClick()
+        dialog = OpenForm(Of posExample.dialogProcessing)()
+        Assert.True(WaitFor(Function() dialog.lblStatus.Text = "Waiting for customer: $4.40, 2 line items, card swiped"))
     End Sub
 
     <Fact>

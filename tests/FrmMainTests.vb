@@ -4,7 +4,9 @@ Public Class FrmMainTests
     Inherits FormTest
 
     <Fact>
-    Public Sub Start_LoadsKeyAndPinFromTheRegistry_AndRefreshRereadsTheStatus()
+    Public Sub Start_CreatesTheKey_LoadsKeyAndPinFromTheRegistry_AndRefreshRereadsTheStatus()
+        OpenMain().Dispose()
+        Assert.NotNull(Registry.CurrentUser.OpenSubKey("PosDeviceServer"))
         Registry.SetValue("HKEY_CURRENT_USER\PosDeviceServer", "SourcePin", "9999")
         Dim form = OpenMain()
         Assert.Equal("YOUR_SOURCE_KEY", form.txtSourceKey.Text)

@@ -28,7 +28,7 @@ Public Class frmMain
         btnTakePayment.Enabled = False
 
         ' This request object is built once and reused by every payment. Each payment handler
-        ' overwrites Amount and LineItems, but no handler resets the other fields.
+        ' overwrites Amount, LineItems and ManuallyKey; the other fields are not reset.
         request = New stage.CheckOutRequest
         request.Software = "Example POS 1.0"
         request.Details = New stage.TransactionDetail
@@ -39,10 +39,9 @@ Public Class frmMain
         ' handler that sets ManuallyKey also sets this flag.
         request.ManuallyKeySpecified = True
 
-        ' A registry value that is missing under an existing key falls back to the default passed
-        ' in. If the PosDeviceServer key itself is missing, GetValue returns Nothing and the box
-        ' is left empty.
-        My.Computer.Registry.CurrentUser.CreateSubKey("SourceKey")
+        ' The PosDeviceServer key is created first, so a value missing under it falls back to the
+        ' default passed in.
+        My.Computer.Registry.CurrentUser.CreateSubKey("PosDeviceServer")
         txtSourceKey.Text = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\PosDeviceServer", "SourceKey", SourceKey)
         ' The fields are copied from the boxes so the dialogs get the stored values, while
         ' getToken reads the boxes directly.
@@ -214,6 +213,8 @@ Public Class frmMain
         request.LineItems = lineItems.ToArray
         request.CompletionMessage = "This is a custom thank you message!"
         request.ScreenHeader = "Order #1234                        John Doe"
+        request.ManuallyKey = False
+        request.ManuallyKeySpecified = True
         dlgprocessing.checkoutrequest = request
         dlgprocessing.SourceKey = SourceKey
         dlgprocessing.Pin = Pin
@@ -340,8 +341,6 @@ Public Class frmMain
         request.Details.Amount = total
         request.Details.AmountSpecified = True
         request.LineItems = lineItems.ToArray
-        ' ManuallyKey stays True on the shared request after this click, and Take Payment does not
-        ' set it back.
         request.ManuallyKey = True
         request.ManuallyKeySpecified = True
         dlgprocessing.checkoutrequest = request
