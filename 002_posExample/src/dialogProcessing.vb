@@ -66,7 +66,7 @@ Public Class dialogProcessing
         getToken.SourceKey = SourceKey
         getToken.ClientIP = "127.0.0.1"
         getToken.PinHash = New stage.ueHash
-        getToken.PinHash.Seed = "5678"
+        getToken.PinHash.Seed = Guid.NewGuid().ToString("N")
         getToken.PinHash.Type = "md5"
 
         ' The hash input is the source key, then the seed, then the pin, in that order. Changing
@@ -130,6 +130,9 @@ Public Class dialogProcessing
             End If
 
         Catch ex As Exception
+            Console.WriteLine("failed to get status: " & ex.Message)
+            lblStatus.Text = "Failed to get status from gateway: " & ex.Message
+            Me.Update()
         End Try
     End Sub
 
