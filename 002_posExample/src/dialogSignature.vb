@@ -63,7 +63,7 @@ Public Class dialogSignature
         UserToken.SourceKey = SourceKey
         UserToken.ClientIP = "127.0.0.1"
         UserToken.PinHash = New stage.ueHash
-        UserToken.PinHash.Seed = "5678"
+        UserToken.PinHash.Seed = Guid.NewGuid().ToString("N")
         UserToken.PinHash.Type = "md5"
         ' SourceKey, Seed and Pin are joined in this order before hashing, so changing the order
         ' changes the hash that is sent.
@@ -122,7 +122,9 @@ Public Class dialogSignature
             End If
 
         Catch ex As Exception
-
+            lblStatus.Text = "Failed to get signature status: " & ex.Message
+            Console.WriteLine("failed to get status: " & ex.Message)
+            Me.Update()
         End Try
     End Sub
 
