@@ -231,6 +231,11 @@ Public Class frmMain
             request.LineItems = lineItems.ToArray
 
             RequestID = client.startCheckOut(getToken(), request)
+            total = 0
+            lineItems.Clear()
+            listItems.Items.Clear()
+            lblTotal.Text = "$" & total
+            btnTakePayment.Enabled = False
 
             MsgBox("Requested payment: " & RequestID)
         Catch ex As Exception
@@ -287,9 +292,11 @@ Public Class frmMain
         'Retrieve a byte array based on the source text
         Dim ByteSource As Byte() = System.Text.Encoding.Default.GetBytes(SourceText)
         'Instantiate an MD5 Provider object
-        Dim Md5Provider As New System.Security.Cryptography.MD5CryptoServiceProvider()
-        'Compute the hash value from the source
-        Dim ByteHash As Byte() = Md5Provider.ComputeHash(ByteSource)
+        Dim ByteHash As Byte()
+        Using Md5Provider As New System.Security.Cryptography.MD5CryptoServiceProvider()
+            'Compute the hash value from the source
+            ByteHash = Md5Provider.ComputeHash(ByteSource)
+        End Using
         'And convert it to String format for return
         Dim sb As System.Text.StringBuilder = New System.Text.StringBuilder()
         Dim i As Integer
