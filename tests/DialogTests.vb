@@ -74,6 +74,17 @@ Public Class DialogTests
     End Sub
 
     <Fact>
+    Public Sub FailedStatusPoll_ShowsTheErrorInBothDialogs()
+        Dim form = OrderOfTwo()
+        form.btnTakePayment.PerformClick()
+        form.btnSigCapture.PerformClick()
+        ' The gateway goes away while both dialogs poll.
+        Gateway.Stop()
+        Assert.True(WaitFor(Function() OpenForm(Of posExample.dialogProcessing)().lblStatus.Text.StartsWith("Failed to get status from gateway: ")))
+        Assert.True(WaitFor(Function() OpenForm(Of posExample.dialogSignature)().lblStatus.Text.StartsWith("Failed to get signature status: ")))
+    End Sub
+
+    <Fact>
     Public Sub EmptyRequestId_SkipsThePoll()
         Dim dialog As New posExample.dialogProcessing With {.SourceKey = "YOUR_SOURCE_KEY", .Pin = "1234"}
         dialog.Show()
