@@ -43,7 +43,10 @@ Module Sale
     Function GetToken(sourceKey As String, pin As String) As ueSecurityToken
         Dim token As New ueSecurityToken With {.SourceKey = sourceKey, .ClientIP = "127.0.0.1"}
         token.PinHash = New ueHash With {.Type = "md5", .Seed = DateTime.Now.Ticks.ToString()}
-        Dim hash = MD5.Create().ComputeHash(Encoding.Default.GetBytes(sourceKey & token.PinHash.Seed & pin))
+        Dim hash As Byte()
+        Using hasher = MD5.Create()
+            hash = hasher.ComputeHash(Encoding.Default.GetBytes(sourceKey & token.PinHash.Seed & pin))
+        End Using
         token.PinHash.HashValue = String.Concat(hash.Select(Function(b) b.ToString("x2")))
         Return token
     End Function

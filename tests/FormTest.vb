@@ -85,7 +85,10 @@ Public MustInherit Class FormTest
 
     ''' <summary>The lowercase hex MD5 of the source key, the seed and the pin.</summary>
     Protected Shared Function PinHash(seed As String, pin As String) As String
-        Dim hash = MD5.Create().ComputeHash(Encoding.UTF8.GetBytes("YOUR_SOURCE_KEY" & seed & pin))
+        Dim hash As Byte()
+        Using hasher = MD5.Create()
+            hash = hasher.ComputeHash(Encoding.UTF8.GetBytes("YOUR_SOURCE_KEY" & seed & pin))
+        End Using
         Return String.Concat(hash.Select(Function(b) b.ToString("x2")))
     End Function
 

@@ -78,10 +78,12 @@ Public Class dialogProcessing
     End Function
 
     Private Function GenerateHash(ByVal SourceText As String) As String
+        Dim ByteHash() As Byte
         'Instantiate an MD5 Provider object
-        Dim Md5 As New MD5CryptoServiceProvider
-        'Compute the hash value from the source
-        Dim ByteHash() As Byte = Md5.ComputeHash(System.Text.Encoding.Default.GetBytes(SourceText))
+        Using Md5 As New MD5CryptoServiceProvider
+            'Compute the hash value from the source
+            ByteHash = Md5.ComputeHash(System.Text.Encoding.Default.GetBytes(SourceText))
+        End Using
 
         'And convert it to String format for return
         Dim stringBuilder As New System.Text.StringBuilder

@@ -73,10 +73,12 @@ Public Class dialogSignature
     End Function
 
     Private Function GenerateHash(ByVal SourceText As String) As String
-        Dim Md5 As New System.Security.Cryptography.MD5CryptoServiceProvider()
-        ' Encoding.Default is the machine's ANSI code page, so non-ASCII characters can give
-        ' different bytes on different machines.
-        Dim ByteHash As Byte() = Md5.ComputeHash(System.Text.Encoding.Default.GetBytes(SourceText))
+        Dim ByteHash As Byte()
+        Using Md5 As New System.Security.Cryptography.MD5CryptoServiceProvider()
+            ' Encoding.Default is the machine's ANSI code page, so non-ASCII characters can give
+            ' different bytes on different machines.
+            ByteHash = Md5.ComputeHash(System.Text.Encoding.Default.GetBytes(SourceText))
+        End Using
 
         Dim sb As New System.Text.StringBuilder()
 

@@ -267,10 +267,12 @@ Public Class frmMain
 
     Private Function GenerateHash(ByVal SourceText As String) As String
 
+        Dim ByteHash As Byte()
         ' Create an MD5 Provider object instance.
-        Dim Md5 As New MD5CryptoServiceProvider()
-        ' Compute the hash value from the source text in the system default encoding.
-        Dim ByteHash As Byte() = Md5.ComputeHash(System.Text.Encoding.Default.GetBytes(SourceText))
+        Using Md5 As New MD5CryptoServiceProvider()
+            ' Compute the hash value from the source text in the system default encoding.
+            ByteHash = Md5.ComputeHash(System.Text.Encoding.Default.GetBytes(SourceText))
+        End Using
         ' And convert it to String format for return.
         Dim sb As New System.Text.StringBuilder
         For counter As Integer = 0 To ByteHash.Length - 1

@@ -134,7 +134,10 @@ Public Class Gateway
         If token Is Nothing OrElse String.IsNullOrEmpty(token.SourceKey) Then Throw New Exception("Invalid source key")
         Dim hash As Object = token.PinHash
         If token.SourceKey <> sourceKey OrElse hash Is Nothing OrElse hash.Type <> "md5" Then Throw New Exception("Invalid source key")
-        Dim bytes = MD5.Create().ComputeHash(Encoding.UTF8.GetBytes(sourceKey & CStr(hash.Seed) & pin))
+        Dim bytes As Byte()
+        Using hasher = MD5.Create()
+            bytes = hasher.ComputeHash(Encoding.UTF8.GetBytes(sourceKey & CStr(hash.Seed) & pin))
+        End Using
         If hash.HashValue <> String.Concat(bytes.Select(Function(b) b.ToString("x2"))) Then Throw New Exception("Invalid pin hash")
     End Sub
 
