@@ -136,7 +136,7 @@ Public Class Gateway
         If token.SourceKey <> sourceKey OrElse hash Is Nothing OrElse hash.Type <> "md5" Then Throw New Exception("Invalid source key")
         Dim bytes As Byte()
         Using hasher = MD5.Create()
-            bytes = hasher.ComputeHash(Encoding.UTF8.GetBytes(sourceKey & CStr(hash.Seed) & pin))
+            bytes = hasher.ComputeHash(Encoding.UTF8.GetBytes(sourceKey & hash.Seed & pin))
         End Using
         If hash.HashValue <> String.Concat(bytes.Select(Function(b) b.ToString("x2"))) Then Throw New Exception("Invalid pin hash")
     End Sub
@@ -229,7 +229,7 @@ Public Class Gateway
     ' The amount of a call: an Amount argument, or the Amount of a request's Details.
     Private Shared Function Amount(args As Object()) As Double
         For Each arg In args
-            If TypeOf arg Is Double Then Return CDbl(arg)
+            If TypeOf arg Is Double Then Return arg
             Dim details = If(arg Is Nothing OrElse arg.GetType().GetProperty("Details") Is Nothing, arg, arg.Details)
             If details IsNot Nothing AndAlso details.GetType().GetProperty("Amount") IsNot Nothing Then Return details.Amount
         Next
