@@ -184,8 +184,8 @@ Public Class frmMain
             statusBottom.Items(1).Text = "Serial #: " & pos.SerialNum
             statusBottom.Items(2).Text = "IP: " & pos.DeviceIP
             ' Only "offline" and "online" count as a registered device. Any other state resets the
-            ' form to the unconnected view and disables the timer, so from then on the status is
-            ' rechecked only through Refresh.
+            ' form to the unconnected view; the timer keeps polling only while the pin is "pending",
+            ' so for any other state the status is rechecked only through Refresh.
             If (pos.State = "offline" Or pos.State = "online") Then
 
                 registered = True
@@ -197,7 +197,7 @@ Public Class frmMain
                 statusBottom.Items(1).Text = "Serial #: - "
                 statusBottom.Items(2).Text = "IP:    - "
                 registered = False
-                timerDeviceStatus.Enabled = False
+                timerDeviceStatus.Enabled = (pos.State = "pending")
 
             End If
             ' Repaints at once so the new labels show before the handler returns.
@@ -337,8 +337,8 @@ Public Class frmMain
 #End Region
 
     Private Sub timerDeviceStatus_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timerDeviceStatus.Tick
-        ' Skips the gateway call while no device is registered.
-        If (registered) Then
+        ' Skips the gateway call while no device is registered or waiting for its pin.
+        If (registered Or lblDeviceStatus.Text = "pending") Then
             Console.WriteLine("updating device status")
             refreshPOSDeviceStatus()
         End If

@@ -184,7 +184,8 @@ Public Class frmMain
                 statusBottom.Items(1).Text = "Serial #: - "
                 statusBottom.Items(2).Text = "IP:    - "
                 registered = False
-                timerDeviceStatus.Enabled = False
+                ' keep polling while the pin is being entered on the device
+                timerDeviceStatus.Enabled = (posdevice.State = "pending")
             End If
             Me.Update()
         Catch ex As Exception
@@ -308,10 +309,10 @@ Public Class frmMain
     Private Sub timerDeviceStatus_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timerDeviceStatus.Tick
         ' this timer is used to wait for the device to respond to our requests. 
         ' Usually this is needed to wait for the device to be registered.
-        If registered Then
+        If registered Or lblDeviceStatus.Text = "pending" Then
             Console.WriteLine("updating device status")
             refreshPOSDeviceStatus()
-            timerDeviceStatus.Enabled = False
+            If registered Then timerDeviceStatus.Enabled = False
         End If
     End Sub
 

@@ -51,6 +51,12 @@ Public Class FrmMainTests
         Assert.Equal("Connect", form.btnGetRegistrationPin.Text)
         form.btnRefresh.PerformClick()
         Assert.Equal("not registered", form.lblDeviceStatus.Text)
+
+        Gateway.PinEnteredLate = True
+        form.btnGetRegistrationPin.PerformClick()
+        Assert.Equal("pending", form.lblDeviceStatus.Text)
+        Assert.True(WaitFor(Function() form.btnGetRegistrationPin.Text = "Disconnect"))
+        Assert.Equal("online", form.lblDeviceStatus.Text)
     End Sub
 
     <Fact>

@@ -30,6 +30,9 @@ Public Class Gateway
     Private ReadOnly sourceKey As String
     Private ReadOnly pin As String
     Private registered As Boolean
+    ' Set, the device takes a new pin only after one status query has found it "pending".
+    Public PinEnteredLate As Boolean
+    Private pending As Boolean
     Private screenMessage As String = ""
     Private lastId As Integer = 1000
     Private ReadOnly requests As New Dictionary(Of String, PosRequest)
@@ -149,9 +152,10 @@ Public Class Gateway
     Private Function Answer(method As MethodInfo, args As Object()) As Object
         Select Case method.Name
             Case "getRegistrationPin"
-                ' The simulated device takes the new pin at once and registers.
+                ' The simulated device takes the new pin and registers, at once unless PinEnteredLate.
                 Dim regPin = NewId()
-                registered = True
+                pending = PinEnteredLate
+                registered = Not pending
                 Console.WriteLine("device registered with pin " & regPin)
                 Return regPin
             Case "getPosDevice"
@@ -162,6 +166,11 @@ Public Class Gateway
                     device.Model = "Simulated POS"
                     device.SerialNum = "SIM-0001"
                     device.DeviceIP = "127.0.0.1"
+                End If
+                If pending Then
+                    device.State = "pending"
+                    pending = False
+                    registered = True
                 End If
                 Return device
             Case "deletePosDeviceRegistration", "clearPosDeviceScreen", "displayPosDeviceScreen", "getPosDeviceScreen"
