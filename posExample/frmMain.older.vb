@@ -32,7 +32,7 @@ Public Class frmMain
 
     ''' <summary>
     ''' The designer enables the timer before Load runs, but its Tick does nothing until a status
-    ''' query sets registered.
+    ''' query sets registered or finds the pin "pending".
     ''' </summary>
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
